@@ -58,6 +58,8 @@ Public Class ayarlar
         End Select
 
         cb_digerini_kilitle.Checked = My.Settings.digerini_kilitle
+
+        cb_hata_duzelt_CheckStateChanged(cb_hata_duzelt, EventArgs.Empty)
     End Sub
 
 
@@ -94,8 +96,8 @@ Public Class ayarlar
 
 
     ''' <summary>
-    ''' Also runs when the Shown handler loads the saved value, but only if the state actually
-    ''' changes. The timeout box is enabled only when both this box and the wait box are checked.
+    ''' The Shown handler calls it once the saved values are loaded, since loading runs it only if
+    ''' the state actually changes. The timeout box is enabled only when both this box and the wait box are checked.
     ''' </summary>
     Private Sub cb_hata_duzelt_CheckStateChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cb_hata_duzelt.CheckStateChanged
         If cb_hata_duzelt.Checked = True Then
