@@ -99,7 +99,7 @@ Public Class FormTests
             frm.btn_tamam.PerformClick()
         End Using
         olaay.My.Settings.Reload()
-        Dim kayitli As Object() = Ayarlar()
+        Dim kayitli As Object() = KayitliAyarlar()
         Assert.Equal(New Object() {42, 3600, True, False, True, False, False, True, 1, 1}, kayitli)
 
         Using frm = AyarlarAc()
@@ -110,10 +110,10 @@ Public Class FormTests
             frm.rb_p0.Checked = True
             frm.btn_iptal.PerformClick()
         End Using
-        Assert.Equal(kayitli, Ayarlar())
+        Assert.Equal(kayitli, KayitliAyarlar())
     End Sub
 
-    Private Shared Function Ayarlar() As Object()
+    Private Shared Function KayitliAyarlar() As Object()
         With olaay.My.Settings
             Return New Object() {.kayit_arasi_gecikme, .islem_zamanasimi, .hata_giderme, .islem_bekle, .pencere_boyutla,
                                  .digerini_kilitle, .gparametre_kullan, .lparametre_kullan, .kayitturu, .pk_sekli}
